@@ -1,6 +1,3 @@
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Serialization
-
 Public Class MonsterDBTests
 
     Private Shared Function Filled() As MonsterDB
